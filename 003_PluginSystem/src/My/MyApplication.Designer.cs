@@ -1,0 +1,14 @@
+using System.ComponentModel;
+using System.Diagnostics;
+using System.Windows.Forms;
+
+namespace PluginSystem.My {
+    [System.CodeDom.Compiler.GeneratedCodeAttribute("MyTemplate", "8.0.0.0")]
+    [EditorBrowsable(EditorBrowsableState.Never)]
+    class MyApplication : Microsoft.VisualBasic.ApplicationServices.ApplicationBase {
+
+        [DebuggerNonUserCode()]
+        public MyApplication() {
+        }
+    }
+}
