@@ -45,17 +45,14 @@ namespace PAKLib
                     // Each entry holds at least four Int32 values (16 bytes), so a count above the
                     // remaining bytes divided by 16 cannot be valid.
                     var numFiles = ReadLength(reader, (f.Length - f.Position) / 16);
-                    var files = new string[numFiles];
-                    var longpaths = new string[numFiles];
+                    var longPaths = new string[numFiles];
+                    var names = new string[numFiles];
                     var fileLengths = new int[numFiles];
 
                     for (var i = 0; i < numFiles; i++)
                     {
-                        // The first string of an entry is the one Save writes from LongPath. The
-                        // constructor call below passes it back as LongPath, so the two fields
-                        // round-trip.
-                        files[i] = new string(reader.ReadChars(ReadLength(reader, f.Length - f.Position)));
-                        longpaths[i] = new string(reader.ReadChars(ReadLength(reader, f.Length - f.Position)));
+                        longPaths[i] = new string(reader.ReadChars(ReadLength(reader, f.Length - f.Position)));
+                        names[i] = new string(reader.ReadChars(ReadLength(reader, f.Length - f.Position)));
                         fileLengths[i] = ReadLength(reader, f.Length - f.Position);
                         // The data length is stored twice, and the second copy is skipped.
                         reader.ReadInt32();
@@ -64,7 +61,7 @@ namespace PAKLib
                     // All data blocks follow the whole table, in table order, so they can only be
                     // read after every entry is parsed.
                     for (var i = 0; i < numFiles; i++)
-                        Files.Add(new File(longpaths[i], files[i], reader.ReadBytes(fileLengths[i])));
+                        Files.Add(new File(names[i], longPaths[i], reader.ReadBytes(fileLengths[i])));
                 }
             }
         }
