@@ -28,7 +28,7 @@ Public Class CharSwitch
     ''' A stored value missing from the table gives index -1, which empties the box. Setting
     ''' SelectedIndex raises SelectedIndexChanged, so loading writes the same value back.
     ''' </summary>
-    Private Sub ChkData(ByRef control As ComboBox, ByVal address As UInteger)
+    Private Sub ChkData(ByVal control As ComboBox, ByVal address As UInteger)
         If ver = 0 Then
             control.SelectedIndex = Array.IndexOf(values, BitConverter.ToUInt32(ObjHost.file, address))
         Else
